@@ -1,0 +1,54 @@
+Partial Class frmRadio
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents TileItem22 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem23 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem24 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileControl2 As DevExpress.XtraEditors.TileControl
+    Friend WithEvents TileGroup1 As DevExpress.XtraEditors.TileGroup
+    Friend WithEvents TileItem25 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem26 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem27 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem28 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem29 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem30 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem31 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem32 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem33 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem34 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem35 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem36 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem37 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem38 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem39 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem40 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem41 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem42 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem43 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileControl4 As DevExpress.XtraEditors.TileControl
+    Friend WithEvents TileGroup3 As DevExpress.XtraEditors.TileGroup
+    Friend WithEvents TileItem44 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem45 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem46 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem47 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem48 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem49 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem51 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem52 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem53 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem54 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem55 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem57 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents XtraTabControl2 As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents XtraTabPage6 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage7 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents TileControl5 As DevExpress.XtraEditors.TileControl
+    Friend WithEvents TileGroup4 As DevExpress.XtraEditors.TileGroup
+    Friend WithEvents TileItem50 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem56 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem58 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem59 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem60 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem61 As DevExpress.XtraEditors.TileItem
+    Friend WithEvents TileItem62 As DevExpress.XtraEditors.TileItem
+End Class
