@@ -18,6 +18,9 @@ Partial Public Class frmRadio
 
   Private Sub frmRadio_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
     AxWindowsMediaPlayer1.Ctlcontrols.stop()
+    ' Mono's NotifyIcon does not join the components container, so the form disposes it here;
+    ' left to its finalizer, it fails once the window system has gone.
+    NotifyIcon1.Dispose()
   End Sub
   Sub CheckForUpdates()
     Try

@@ -82,7 +82,7 @@ Namespace AxWMPLib
             _playState = WMPLib.WMPPlayState.wmppsStopped
         End Sub
 
-        Private Property volume As Integer = 50 Implements WMPLib.IWMPSettings.volume
+        Private Property volume As Integer Implements WMPLib.IWMPSettings.volume
         Private Property mute As Boolean Implements WMPLib.IWMPSettings.mute
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
