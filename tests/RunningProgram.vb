@@ -48,11 +48,15 @@ Friend NotInheritable Class RunningProgram
         Loop
     End Function
 
-    ''' <summary>Delivers a left click at a point of a control as the window system does.</summary>
+    ''' <summary>Delivers a left button press at a point of a control as the window system does.</summary>
+    Public Shared Sub PressAt(target As Control, location As Point)
+        Deliver(target, Message.Create(target.Handle, &H201, New IntPtr(1), New IntPtr((location.Y << 16) Or location.X)))
+    End Sub
+
+    ''' <summary>Delivers a left click, press and release, at a point of a control.</summary>
     Public Shared Sub ClickAt(target As Control, location As Point)
-        Dim lParam As New IntPtr((location.Y << 16) Or location.X)
-        Deliver(target, Message.Create(target.Handle, &H201, New IntPtr(1), lParam))
-        Deliver(target, Message.Create(target.Handle, &H202, IntPtr.Zero, lParam))
+        PressAt(target, location)
+        Deliver(target, Message.Create(target.Handle, &H202, IntPtr.Zero, New IntPtr((location.Y << 16) Or location.X)))
     End Sub
 
     Private Shared Sub Deliver(target As Control, message As Message)
