@@ -74,7 +74,7 @@ Namespace DevExpress.XtraEditors
     Public Class SimpleButton
         Inherits Button
 
-        Private ReadOnly _tip As New ToolTip
+        Private ReadOnly _tip As New ToolTip With {.ShowAlways = True}
         Private _imageLocation As ImageLocation
 
         Public Property ImageLocation As ImageLocation
