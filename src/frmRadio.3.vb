@@ -143,10 +143,10 @@ Partial Public Class frmRadio
   End Sub
 
   ''' <summary>
-  ''' Minimizing moves the window, so this handler sees WindowState = Minimized and sends the
-  ''' window to the tray instead of the taskbar.
+  ''' Minimizing moves the window on Windows and resizes it under Mono, so this handler sees
+  ''' WindowState = Minimized and sends the window to the tray instead of the taskbar.
   ''' </summary>
-  Private Sub frmRadio_Move(sender As System.Object, e As System.EventArgs) Handles Me.Move
+  Private Sub frmRadio_Move(sender As System.Object, e As System.EventArgs) Handles Me.Move, Me.Resize
 
     If Me.WindowState = FormWindowState.Minimized Then
       Try

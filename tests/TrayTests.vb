@@ -1,0 +1,102 @@
+Imports System.Reflection
+Imports WMPLib
+
+Public Class TrayTests
+
+    Private Shared Function Balloon() As Object
+        Return Application.OpenForms.Cast(Of Form)().Single(Function(f) f.GetType().Name = "BalloonWindow")
+    End Function
+
+    ''' <summary>A double-click on the tray icon, as Mono's icon window raises it.</summary>
+    Private Shared Sub DoubleClick(icon As NotifyIcon)
+        GetType(NotifyIcon).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(icon, {New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)})
+    End Sub
+
+    Private Shared Sub AssertBalloonTells(form As frmRadio)
+        Assert.Equal("Radio HD+ " & form.LabelControl4.Text, Balloon().Title)
+        Assert.Equal(form.Label1.Text, Balloon().Text)
+    End Sub
+
+    <Fact>
+    Public Sub HideToTrayThenADoubleClickOnTheIconRestores()
+        Using program As New RunningProgram
+            Dim form As frmRadio = program.Form
+            program.Run(
+                Sub()
+                    form.NotifyIcon1.Visible = False
+                    RunningProgram.ClickAt(form.TileControl1, New Point(58, 58))
+                    form.SimpleButton4.PerformClick()
+                    Assert.False(form.Visible)
+                    Assert.True(form.NotifyIcon1.Visible)
+                    AssertBalloonTells(form)
+
+                    DoubleClick(form.NotifyIcon1)
+                    Assert.True(form.Visible)
+                    Assert.False(form.NotifyIcon1.Visible)
+                End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MinimisingHidesTheWindowToTheTray()
+        Using program As New RunningProgram
+            Dim form As frmRadio = program.Form
+            program.Run(
+                Sub()
+                    form.NotifyIcon1.Visible = False
+                    form.WindowState = FormWindowState.Minimized
+                End Sub)
+            Assert.NotNull(RunningProgram.WaitFor(Function() If(program.Read(Function() form.Visible), Nothing, form)))
+            program.Run(
+                Sub()
+                    Assert.True(form.NotifyIcon1.Visible)
+                    AssertBalloonTells(form)
+                End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheMenusShowShowsTheWindowAndLeavesTheIcon()
+        Using program As New RunningProgram
+            Dim form As frmRadio = program.Form
+            program.Run(
+                Sub()
+                    form.SimpleButton4.PerformClick()
+                    form.ShowToolStripMenuItem.PerformClick()
+                    Assert.True(form.Visible)
+                    Assert.True(form.NotifyIcon1.Visible)
+                End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheMenusInfoRepeatsStationAndTitleInABalloon()
+        Using program As New RunningProgram
+            Dim form As frmRadio = program.Form
+            program.Run(
+                Sub()
+                    RunningProgram.ClickAt(form.TileControl1, New Point(58, 58))
+                    Balloon().Close()
+                    form.NextToolStripMenuItem.PerformClick()
+                    Assert.Equal("Radio HD+ Radio Teen Taal (128 Kbps)", Balloon().Title)
+                    Assert.Equal("http://88.190.53.33:8000", Balloon().Text)
+                End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheMenusExitEndsTheProgramAndStopsThePlayer()
+        Using program As New RunningProgram
+            Dim form As frmRadio = program.Form
+            Dim player As AxWMPLib.AxWindowsMediaPlayer = form.AxWindowsMediaPlayer1
+            program.Run(
+                Sub()
+                    RunningProgram.ClickAt(form.TileControl1, New Point(58, 58))
+                    form.ExitToolStripMenuItem.PerformClick()
+                End Sub)
+            Assert.True(program.Ended)
+            Assert.Equal(WMPPlayState.wmppsStopped, player.playState)
+        End Using
+    End Sub
+
+End Class
