@@ -33,13 +33,13 @@ Partial Public Class frmRadio
         ' throws when the target file already exists.
         My.Computer.FileSystem.DeleteFile(VersionPath)
       End If
-      My.Computer.Network.DownloadFile("https://updates.example/RadioHD/version.txt", VersionPath)
+      My.Computer.Network.DownloadFile(My.Settings.UpdateAddress + "version.txt", VersionPath)
       Dim NewVersion As String = My.Computer.FileSystem.ReadAllText(VersionPath)
       If OnVersion <> NewVersion Then
         MsgBox("A new version Of Radio HD+ is available and ready to download.")
         ' Navigating WebBrowser1 to the .msi leaves the installer download to the browser
         ' control.
-        WebBrowser1.Navigate("https://updates.example/RadioHD/RadioHD.msi")
+        WebBrowser1.Navigate(My.Settings.UpdateAddress + "RadioHD.msi")
       Else
 
       End If

@@ -1,3 +1,5 @@
+Imports System.Net
+Imports System.Net.Sockets
 Imports System.Reflection
 Imports System.Threading
 
@@ -7,20 +9,49 @@ Imports System.Threading
 ''' Starts the program through its compiler-made Main on a thread of its own, as a user's start
 ''' does, and lets a test act on the form it opened, on that form's thread.
 ''' </summary>
+''' <remarks>
+''' Mono's Windows Forms synchronization context posts to the thread that first made it, which in
+''' a process of many starts is long gone; the background worker of a later start would then never
+''' report its end. So each start's thread keeps a plain context, and its worker reports on the
+''' thread pool (the program handles no worker event but DoWork).
+''' </remarks>
 Friend NotInheritable Class RunningProgram
     Implements IDisposable
 
-    Private ReadOnly _thread As New Thread(AddressOf frmRadio.Main)
+    Private ReadOnly _thread As New Thread(
+        Sub()
+            SynchronizationContext.SetSynchronizationContext(New SynchronizationContext)
+            frmRadio.Main()
+        End Sub)
 
-    Public Sub New()
+    Shared Sub New()
+        WindowsFormsSynchronizationContext.AutoInstall = False
+    End Sub
+
+    ''' <summary>
+    ''' Starts the program with its update check pointed at the given address, or by default at a
+    ''' local port where nothing listens, so that no check waits on a name lookup.
+    ''' </summary>
+    Public Sub New(Optional updateAddress As String = Nothing)
+        Global.Radio_HD_.My.MySettings.Default("UpdateAddress") = If(updateAddress, FreeAddress())
         _thread.SetApartmentState(ApartmentState.STA)
         _thread.IsBackground = True
+        ' A form of an earlier start may still be on its way out of the open forms.
+        Dim earlier As frmRadio() = Application.OpenForms.OfType(Of frmRadio)().ToArray()
         _thread.Start()
-        Form = WaitFor(Function() Application.OpenForms.OfType(Of frmRadio)().FirstOrDefault(Function(f) f.IsHandleCreated))
+        WaitUntil(Function() Application.OpenForms.OfType(Of frmRadio)().Any(Function(f) f.IsHandleCreated AndAlso Not earlier.Contains(f)))
+        Form = Application.OpenForms.OfType(Of frmRadio)().First(Function(f) Not earlier.Contains(f))
         ' Load runs before the message loop, so this call returns only once Load has finished.
         Run(Sub()
             End Sub)
     End Sub
+
+    ''' <summary>Whether the update check that Load started has ended, within ten seconds.</summary>
+    Public ReadOnly Property Checked As Boolean
+        Get
+            Return WaitUntil(Function() Not Read(Function() Form.BackgroundWorker1.IsBusy))
+        End Get
+    End Property
 
     Public ReadOnly Property Form As frmRadio
 
@@ -38,14 +69,23 @@ Friend NotInheritable Class RunningProgram
         Return CType(Form.Invoke(value), T)
     End Function
 
-    ''' <summary>Waits up to ten seconds for a value other than Nothing.</summary>
-    Public Shared Function WaitFor(Of T As Class)(value As Func(Of T)) As T
+    ''' <summary>An update address on a local port where nothing listens.</summary>
+    Public Shared Function FreeAddress() As String
+        Dim probe As New TcpListener(IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port As Integer = CType(probe.LocalEndpoint, IPEndPoint).Port
+        probe.Stop()
+        Return "http://127.0.0.1:" & port & "/RadioHD/"
+    End Function
+
+    ''' <summary>Waits up to ten seconds for a condition; False if it never held.</summary>
+    Public Shared Function WaitUntil(condition As Func(Of Boolean)) As Boolean
         Dim deadline As Date = Date.Now.AddSeconds(10)
-        Do
-            Dim found As T = value()
-            If found IsNot Nothing OrElse Date.Now > deadline Then Return found
+        Do Until condition()
+            If Date.Now > deadline Then Return False
             Thread.Sleep(50)
         Loop
+        Return True
     End Function
 
     ''' <summary>Delivers a left button press at a point of a control as the window system does.</summary>
@@ -65,6 +105,8 @@ Friend NotInheritable Class RunningProgram
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If _thread.IsAlive Then
+            ' The next start's check would otherwise share version.txt with this one's.
+            Assert.True(Checked)
             Form.BeginInvoke(Sub() Form.Close())
             _thread.Join(10000)
         End If

@@ -46,7 +46,7 @@ Public Class TrayTests
                     form.NotifyIcon1.Visible = False
                     form.WindowState = FormWindowState.Minimized
                 End Sub)
-            Assert.NotNull(RunningProgram.WaitFor(Function() If(program.Read(Function() form.Visible), Nothing, form)))
+            Assert.True(RunningProgram.WaitUntil(Function() Not program.Read(Function() form.Visible)))
             program.Run(
                 Sub()
                     Assert.True(form.NotifyIcon1.Visible)
