@@ -8,41 +8,34 @@ Public Class MarqueeTests
 
     <Fact>
     Public Sub EachTickMovesTheTitleLeftAndWrapsItOnceItHasLeft()
-        Using program As New RunningProgram
-            Dim form As frmRadio = program.Form
-            program.Run(
-                Sub()
-                    form.Timer1.Enabled = False
-                    Dim label As Label = form.Label1
-                    label.Left = 100
-                    Tick(form)
-                    Assert.Equal(97, label.Left)
+        RunningProgram.WithForm(
+            Sub(form)
+                form.Timer1.Enabled = False
+                Dim label As Label = form.Label1
+                label.Left = 100
+                Tick(form)
+                Assert.Equal(97, label.Left)
 
-                    label.Left = -label.Width
-                    Tick(form)
-                    Assert.Equal(-label.Width - 3, label.Left)
-                    Tick(form)
-                    Assert.Equal(form.GroupControl1.Width, label.Left)
-                End Sub)
-        End Using
+                label.Left = -label.Width
+                Tick(form)
+                Assert.Equal(-label.Width - 3, label.Left)
+                Tick(form)
+                Assert.Equal(form.GroupControl1.Width, label.Left)
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub ATickRefreshesTheTitleFromThePlayerAndANewTitleRaisesABalloon()
-        Using program As New RunningProgram
-            Dim form As frmRadio = program.Form
-            program.Run(
-                Sub()
-                    form.Timer1.Enabled = False
-                    form.AxWindowsMediaPlayer1.URL = "http://stream.test/one"
-                    Tick(form)
-                    Assert.Equal("http://stream.test/one", form.Label1.Text)
-                    Assert.Equal("", form.Label2.Text)
-                    Dim balloon As Object = Application.OpenForms.Cast(Of Form)().Single(Function(f) f.GetType().Name = "BalloonWindow")
-                    Assert.Equal("Radio HD+ No Info Available", balloon.Title)
-                    Assert.Equal("http://stream.test/one", balloon.Text)
-                End Sub)
-        End Using
+        RunningProgram.WithForm(
+            Sub(form)
+                form.Timer1.Enabled = False
+                form.AxWindowsMediaPlayer1.URL = "http://stream.test/one"
+                Tick(form)
+                Assert.Equal("http://stream.test/one", form.Label1.Text)
+                Assert.Equal("", form.Label2.Text)
+                Assert.Equal("Radio HD+ No Info Available", RunningProgram.Balloon().Title)
+                Assert.Equal("http://stream.test/one", RunningProgram.Balloon().Text)
+            End Sub)
     End Sub
 
 End Class

@@ -46,6 +46,23 @@ Friend NotInheritable Class RunningProgram
             End Sub)
     End Sub
 
+    ''' <summary>Starts the program, runs a test on its form's thread, and closes it.</summary>
+    Public Shared Sub WithForm(test As Action(Of frmRadio))
+        Using program As New RunningProgram
+            program.Run(Sub() test(program.Form))
+        End Using
+    End Sub
+
+    ''' <summary>The centre of a tile: tiles of 100 px stand in a row, 8 px apart and from the edges.</summary>
+    Public Shared Function TileCentre(index As Integer) As Point
+        Return New Point(8 + index * 108 + 50, 58)
+    End Function
+
+    ''' <summary>The balloon that Mono's tray icon shows, one at a time.</summary>
+    Public Shared Function Balloon() As Object
+        Return Application.OpenForms.Cast(Of Form)().Single(Function(f) f.GetType().Name = "BalloonWindow")
+    End Function
+
     ''' <summary>Whether the update check that Load started has ended, within ten seconds.</summary>
     Public ReadOnly Property Checked As Boolean
         Get
