@@ -44,6 +44,9 @@ Friend NotInheritable Class RunningProgram
         ' Load runs before the message loop, so this call returns only once Load has finished.
         Run(Sub()
             End Sub)
+        ' The window manager maps and then activates the window. Hidden before that, the window can
+        ' leave Mono waiting for an unmap that never comes.
+        WaitUntil(Function() Read(Function() System.Windows.Forms.Form.ActiveForm Is Form))
     End Sub
 
     ''' <summary>Starts the program, runs a test on its form's thread, and closes it.</summary>
