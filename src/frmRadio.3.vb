@@ -26,7 +26,7 @@ Partial Public Class frmRadio
     Try
 
       Dim VersionPath As String = Application.StartupPath + "/version.txt"
-      Dim OnVersion As String = My.Application.Info.Version.ToString
+      Dim OnVersion As Version = My.Application.Info.Version
 
       If My.Computer.FileSystem.FileExists(VersionPath) = True Then
         ' The old copy is deleted first because DownloadFile without the overwrite argument
@@ -34,8 +34,8 @@ Partial Public Class frmRadio
         My.Computer.FileSystem.DeleteFile(VersionPath)
       End If
       My.Computer.Network.DownloadFile(My.Settings.UpdateAddress + "version.txt", VersionPath)
-      Dim NewVersion As String = My.Computer.FileSystem.ReadAllText(VersionPath)
-      If OnVersion <> NewVersion Then
+      Dim NewVersion As Version = Version.Parse(My.Computer.FileSystem.ReadAllText(VersionPath).Trim())
+      If NewVersion > OnVersion Then
         MsgBox("A new version Of Radio HD+ is available and ready to download.")
         ' Navigating WebBrowser1 to the .msi leaves the installer download to the browser
         ' control.
@@ -180,148 +180,148 @@ Partial Public Class frmRadio
   End Sub
 
   ''' <summary>
-  ''' Each tile handler follows the same order: set the URL, play, read the title, then set the
-  ''' station label. Label1 changes before LabelControl4, so a balloon raised from
-  ''' Label1_TextChanged here still carries the previous station label.
+  ''' Each tile handler follows the same order: set the URL, play, set the station label, then
+  ''' read the title. LabelControl4 changes before Label1, so a balloon raised from
+  ''' Label1_TextChanged here carries the new station label.
   ''' </summary>
   Private Sub TileItem1_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem1.ItemClick
     AxWindowsMediaPlayer1.URL = "http://88.190.53.33:8000"
     ' The title read right after play gets whatever the stream has reported so far. Timer1
     ' replaces it on later ticks.
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "Radio Teen Taal (128 Kbps)"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem2_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem2.ItemClick
     AxWindowsMediaPlayer1.URL = "http://88.191.162.121:8000"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "Mast Radio (Noise Filtered)"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem3_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem3.ItemClick
     AxWindowsMediaPlayer1.URL = "http://198.178.123.14:7446"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "Desi Non-Stop Hits"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem4_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem4.ItemClick
     AxWindowsMediaPlayer1.URL = "http://83.84.114.210:8000"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "DesiZone Radio "
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem5_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem5.ItemClick
     AxWindowsMediaPlayer1.URL = "http://209.73.138.42:5266"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "Radio Souparnika"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem6_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem6.ItemClick
     AxWindowsMediaPlayer1.URL = "http://184.154.145.114:8128"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "Dushh.Fm"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem7_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem7.ItemClick
     AxWindowsMediaPlayer1.URL = "http://174.36.206.197:8198"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "Radio Afsana"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem8_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem8.ItemClick
     AxWindowsMediaPlayer1.URL = "http://192.99.8.192:3224"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "DesiNetworks - Best of Bollywood / Punjabi / Bhangra / Hindi"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem9_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem9.ItemClick
     AxWindowsMediaPlayer1.URL = "http://82.94.166.99:80"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "RMG Live stream"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem10_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem10.ItemClick
     AxWindowsMediaPlayer1.URL = "http://50.7.70.58:8777"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "Radio Chili"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem11_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem11.ItemClick
     AxWindowsMediaPlayer1.URL = "http://123.176.41.8:8056"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "Hungama-Hindi-Hot-Hits"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem12_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem12.ItemClick
     AxWindowsMediaPlayer1.URL = "http://162.221.191.51:9998"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "Taal Radio"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem13_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem13.ItemClick
     AxWindowsMediaPlayer1.URL = "http://198.100.148.141:9999"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "Back 2 Back"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem14_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem14.ItemClick
     AxWindowsMediaPlayer1.URL = "http://50.7.70.66:8485"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "Radio HSL - Hit Hai Toh Bajega!"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem15_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem15.ItemClick
     AxWindowsMediaPlayer1.URL = "http://209.105.250.69:8475"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "Sai Bhakti Radio"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem16_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem16.ItemClick
     AxWindowsMediaPlayer1.URL = "http://192.30.161.181:8021"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "Radio Chann Pardesi - I"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem17_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem17.ItemClick
     AxWindowsMediaPlayer1.URL = "http://50.7.98.106:8512"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "Bollywood Hindi - Sada Bahar Music Radio"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem18_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem18.ItemClick
     AxWindowsMediaPlayer1.URL = "http://217.79.179.162:9984"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "The Magic Radio"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem19_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem19.ItemClick
     AxWindowsMediaPlayer1.URL = "http://198.178.123.14:8216"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "Non Stop Hindi"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem20_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem20.ItemClick
     AxWindowsMediaPlayer1.URL = "http://192.30.161.182:8039"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "Radio Chann Pardesi - II"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem21_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem21.ItemClick
     AxWindowsMediaPlayer1.URL = "http://208.115.222.206:9962"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "RadioCity NXT"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem22_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem22.ItemClick
     AxWindowsMediaPlayer1.URL = "http://65.18.172.173:8000"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "24x7 Vedic Chanting with Bija Mantras for Subtler Peace Of Mind/Relaxation"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
   Private Sub TileItem23_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileItem23.ItemClick
     AxWindowsMediaPlayer1.URL = "http://50.7.77.114:8174"
     AxWindowsMediaPlayer1.Ctlcontrols.play()
-    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
     LabelControl4.Text = "Hits Of Bollywood"
+    Label1.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.getItemInfo("Title")
   End Sub
 End Class

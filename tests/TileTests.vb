@@ -8,6 +8,7 @@ Public Class TileTests
         Assert.Equal(WMPPlayState.wmppsPlaying, form.AxWindowsMediaPlayer1.playState)
         Assert.Equal(url, form.Label1.Text)
         Assert.Equal(station, form.LabelControl4.Text)
+        Assert.Equal("Radio HD+ " & station, RunningProgram.Balloon().Title)
     End Sub
 
     <Fact>

@@ -64,8 +64,8 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
-    Public Sub ADifferentVersionShowsTheMessage()
-        Using server As New UpdateServer("0.0.0.1")
+    Public Sub ANewerVersionShowsTheMessage()
+        Using server As New UpdateServer("99.0.0.0")
             CheckAgainst(server.Address,
                 Sub()
                     Assert.True(RunningProgram.WaitUntil(Function() MessageBoxes().Length = 1))
@@ -77,13 +77,15 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
-    Public Sub TheProgramsOwnVersionShowsNoMessage()
+    Public Sub TheProgramsOwnVersionEndingInALineBreakOrAnOlderOneShowsNoMessage()
         ' My.Application.Info reads the entry assembly, which here is the test runner.
-        Using server As New UpdateServer(Assembly.GetEntryAssembly().GetName().Version.ToString())
-            CheckAgainst(server.Address, Sub()
-                                         End Sub)
-            Assert.Equal(1, server.Requests)
-        End Using
+        For Each version As String In {Assembly.GetEntryAssembly().GetName().Version.ToString() & vbCrLf, "0.0.0.1"}
+            Using server As New UpdateServer(version)
+                CheckAgainst(server.Address, Sub()
+                                             End Sub)
+                Assert.Equal(1, server.Requests)
+            End Using
+        Next
     End Sub
 
     <Fact>
