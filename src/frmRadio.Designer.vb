@@ -81,7 +81,7 @@ Partial Class frmRadio
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.ShowToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.NextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.InfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GroupControl3 = New DevExpress.XtraEditors.GroupControl()
         Me.XtraTabControl1 = New DevExpress.XtraTab.XtraTabControl()
@@ -472,7 +472,7 @@ Partial Class frmRadio
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ShowToolStripMenuItem, Me.NextToolStripMenuItem, Me.ExitToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ShowToolStripMenuItem, Me.InfoToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(104, 70)
         '
@@ -483,12 +483,12 @@ Partial Class frmRadio
         Me.ShowToolStripMenuItem.Size = New System.Drawing.Size(103, 22)
         Me.ShowToolStripMenuItem.Text = "Show"
         '
-        'NextToolStripMenuItem
+        'InfoToolStripMenuItem
         '
-        Me.NextToolStripMenuItem.Image = My.Resources.Resources._1394900368_info_g
-        Me.NextToolStripMenuItem.Name = "NextToolStripMenuItem"
-        Me.NextToolStripMenuItem.Size = New System.Drawing.Size(103, 22)
-        Me.NextToolStripMenuItem.Text = "Info"
+        Me.InfoToolStripMenuItem.Image = My.Resources.Resources._1394900368_info_g
+        Me.InfoToolStripMenuItem.Name = "InfoToolStripMenuItem"
+        Me.InfoToolStripMenuItem.Size = New System.Drawing.Size(103, 22)
+        Me.InfoToolStripMenuItem.Text = "Info"
         '
         'ExitToolStripMenuItem
         '

@@ -172,10 +172,9 @@ Partial Public Class frmRadio
   End Sub
 
   ''' <summary>
-  ''' Repeats the current station and title as a balloon. Despite the item's name, it does not
-  ''' change the station.
+  ''' Repeats the current station and title as a balloon.
   ''' </summary>
-  Private Sub NextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles NextToolStripMenuItem.Click
+  Private Sub InfoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles InfoToolStripMenuItem.Click
     NotifyIcon1.ShowBalloonTip(10000, "Radio HD+ " + LabelControl4.Text, Label1.Text, ToolTipIcon.Info)
   End Sub
 

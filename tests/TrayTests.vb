@@ -65,7 +65,7 @@ Public Class TrayTests
             Sub(form)
                 RunningProgram.ClickAt(form.TileControl1, RunningProgram.TileCentre(0))
                 RunningProgram.Balloon().Close()
-                form.NextToolStripMenuItem.PerformClick()
+                form.InfoToolStripMenuItem.PerformClick()
                 Assert.Equal("Radio HD+ Radio Teen Taal (128 Kbps)", RunningProgram.Balloon().Title)
                 Assert.Equal("http://88.190.53.33:8000", RunningProgram.Balloon().Text)
             End Sub)
