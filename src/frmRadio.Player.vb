@@ -26,7 +26,7 @@ Partial Public Class frmRadio
     Try
 
       Dim VersionPath As String = Application.StartupPath + "/version.txt"
-      Dim OnVersion As Version = My.Application.Info.Version
+      Dim CurrentVersion As Version = My.Application.Info.Version
 
       If My.Computer.FileSystem.FileExists(VersionPath) = True Then
         ' The old copy is deleted first because DownloadFile without the overwrite argument
@@ -35,7 +35,7 @@ Partial Public Class frmRadio
       End If
       My.Computer.Network.DownloadFile(My.Settings.UpdateAddress + "version.txt", VersionPath)
       Dim NewVersion As Version = Version.Parse(My.Computer.FileSystem.ReadAllText(VersionPath).Trim())
-      If NewVersion > OnVersion Then
+      If NewVersion > CurrentVersion Then
         MsgBox("A new version Of Radio HD+ is available and ready to download.")
         ' Navigating WebBrowser1 to the .msi leaves the installer download to the browser
         ' control.
